@@ -1,0 +1,41 @@
+Public Class markerbig
+    ''' <summary>
+    ''' Holds "moving" or "stopped"; Load sets "moving" and each click toggles it.
+    ''' </summary>
+    Dim curstate As String
+
+    Private Sub markerbig_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
+        If curstate = "moving" Then
+            Dim xloc2 As String = (Cursor.Position.X - 55)
+            Dim yloc2 As String = (Cursor.Position.Y - 30)
+            ' Moved once more before the timer stops, so the marker pins at the latest pointer
+            ' position.
+            Me.Location = New Point(xloc2, yloc2)
+            MouseToWindowLoc.Stop()
+            Cursor.Show()
+            curstate = "stopped"
+        ElseIf curstate = "stopped" Then
+            Cursor.Hide()
+            MouseToWindowLoc.Start()
+            curstate = "moving"
+        End If
+    End Sub
+
+    Private Sub markerbig_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        curstate = "moving"
+        Cursor.Hide()
+    End Sub
+
+    Private Sub MouseToWindowLoc_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MouseToWindowLoc.Tick
+        ' Offsets the form from the pointer: pointer (500, 400) puts the form at (445, 370).
+        Dim xloc As String = (Cursor.Position.X - 55)
+        Dim yloc As String = (Cursor.Position.Y - 30)
+        Dim X As Integer = xloc
+        Dim Y As Integer = yloc
+        Me.Location = New Point(X, Y)
+    End Sub
+
+    Private Sub RemoveMarkerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveMarkerToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+End Class
