@@ -63,6 +63,7 @@ Public Class main
         markerbig.Close() 'close large marker
     End Sub
     Private Sub main_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        NotifyIcon1.Visible = False 'Takes the tray icon away; under Mono a disposed icon left visible stops the program from ending
     End Sub
     Private Sub RemoveAllMarkersToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RemoveAllMarkersToolStripMenuItem.Click
         'Close all markers

@@ -72,6 +72,7 @@ Public Class MainWindowTests
                 App.Application.Run({})
                 Assert.True(shown)
                 Assert.True(main.IsDisposed)
+                Assert.False(main.NotifyIcon1.Visible)
             End Sub)
     End Sub
 End Class
