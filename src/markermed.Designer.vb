@@ -54,6 +54,7 @@ Partial Class markermed
         Me.BackgroundImage = Global.Virtual_Marker.My.Resources.marker
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.ClientSize = New System.Drawing.Size(45, 45)
+        Me.ContextMenuStrip = Me.ContextMenuStrip1
         Me.DoubleBuffered = True
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "markermed"
