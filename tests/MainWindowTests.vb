@@ -10,7 +10,7 @@ Public Class MainWindowTests
                 For Each size In sizes
                     main.Show()
                     size.Item1.PerformClick()
-                    WaitFor(Function() False, 100)
+                    WaitFor(Function() False, 100) 'lets checkRadioButton take the choice
                     main.Button1.PerformClick()
                     Assert.False(main.Visible)
                     Assert.True(size.Item2.Visible, size.Item2.Name)
