@@ -38,4 +38,8 @@ Public Class marker
     Private Sub RemoveMarkerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveMarkerToolStripMenuItem.Click
         Me.Close()
     End Sub
+
+    Private Sub marker_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        If curstate = "moving" Then Cursor.Show() 'Balances the Cursor.Hide of Load or of the last click
+    End Sub
 End Class
