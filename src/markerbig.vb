@@ -6,11 +6,9 @@ Public Class markerbig
 
     Private Sub markerbig_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
         If curstate = "moving" Then
-            Dim xloc2 As String = (Cursor.Position.X - 55)
-            Dim yloc2 As String = (Cursor.Position.Y - 30)
             ' Moved once more before the timer stops, so the marker pins at the latest pointer
             ' position.
-            Me.Location = New Point(xloc2, yloc2)
+            Me.Location = New Point(Cursor.Position.X - 55, Cursor.Position.Y - 30)
             MouseToWindowLoc.Stop()
             Cursor.Show()
             curstate = "stopped"
@@ -28,11 +26,7 @@ Public Class markerbig
 
     Private Sub MouseToWindowLoc_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MouseToWindowLoc.Tick
         ' Offsets the form from the pointer: pointer (500, 400) puts the form at (445, 370).
-        Dim xloc As String = (Cursor.Position.X - 55)
-        Dim yloc As String = (Cursor.Position.Y - 30)
-        Dim X As Integer = xloc
-        Dim Y As Integer = yloc
-        Me.Location = New Point(X, Y)
+        Me.Location = New Point(Cursor.Position.X - 55, Cursor.Position.Y - 30)
     End Sub
 
     Private Sub RemoveMarkerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveMarkerToolStripMenuItem.Click
